@@ -645,6 +645,5 @@ Partial Public Class TrenutniJezik
     Private Sub NotifyPropertyChanged(ByVal info As String)
         RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(info))
     End Sub
-    Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
 
 End Class

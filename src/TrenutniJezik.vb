@@ -54,4 +54,16 @@ Partial Public Class TrenutniJezik
     ''' told apart from the first one.
     ''' </summary>
     Private disposedValue As Boolean
+
+    Protected Overridable Sub Dispose(ByVal disposing As Boolean)
+        If Not disposedValue Then
+            If disposing AndAlso dbBrojevi IsNot Nothing Then dbBrojevi.Dispose()
+            disposedValue = True
+        End If
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dispose(True)
+        GC.SuppressFinalize(Me)
+    End Sub
 End Class
