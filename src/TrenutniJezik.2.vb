@@ -1168,7 +1168,7 @@ Partial Public Class TrenutniJezik
 
     Public Property Global_Komentar_Dvotocka() As String
         Get
-            Return _Global_Komentar
+            Return _Global_Komentar + " :"
         End Get
         Set(ByVal value As String)
         End Set
@@ -1547,7 +1547,7 @@ Partial Public Class TrenutniJezik
 
     Public Property Global_NabavaIznos_Dvotocka() As String
         Get
-            Return _Global_NabavaIznos
+            Return _Global_NabavaIznos + " :"
         End Get
         Set(ByVal value As String)
 

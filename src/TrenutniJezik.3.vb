@@ -531,7 +531,7 @@ Partial Public Class TrenutniJezik
             Return Me._Global_ProdajnaVrijednostMalo.ToUpper & " :"
         End Get
         Set(value As String)
-            Me.NotifyPropertyChanged("Global_ProdajnaVrijednost")
+            Me.NotifyPropertyChanged("Global_ProdajnaVrijednost_Dvotocka")
         End Set
     End Property
     Public Property Global_ProdajniIznos() As String
@@ -1084,7 +1084,7 @@ Partial Public Class TrenutniJezik
     End Property
     Public Property Global_ZiroRacun_Dvotocka() As String
         Get
-            Return Me._Global_ZiroRacun
+            Return Me._Global_ZiroRacun & " :"
         End Get
         Set(value As String)
             Me._Global_ZiroRacun = value

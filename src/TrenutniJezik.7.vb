@@ -670,6 +670,7 @@ Partial Public Class TrenutniJezik
         End Get
         Set(ByVal value As String)
             _frmUnosNarudzbenice_VrijediDana = value
+            NotifyPropertyChanged("frmUnosNarudzbenice_VrijediDana")
             NotifyPropertyChanged("frmUnosNarudzbenice_VrijediDana_Dvotocka")
         End Set
     End Property

@@ -379,8 +379,8 @@ Partial Public Class TrenutniJezik
 
         ' Number words, apparently used when writing amounts out in words.
         _Veznik = "i"
-        _StotinaM = "sto"
-        _Stotina = "stotine"
+        _Stotina = "sto"
+        _StotinaM = "stotine"
         _Tisuca = "tisuća"
         _TisucaM = "tisuće"
         _Milijun = "milijun"
@@ -548,7 +548,7 @@ Partial Public Class TrenutniJezik
                 ReturnValue = "Iznos"
 
             Case "IznosIznos"
-                ReturnValue = "IZNOS"
+                ReturnValue = "IZNOS :"
 
             Case "Storno"
                 ReturnValue = "STORNO"
