@@ -21,4 +21,26 @@ Friend Module Baza
         End Using
     End Function
 
+    Sub DodajJezik(mapa As String, id As Integer, naziv As String, osnovni As Integer, veznik As String)
+        Izvrsi(mapa, "INSERT INTO Jezici (ID, Naziv, Osnovni, GID, Veznik) VALUES (?, ?, ?, ?, ?)", id, naziv, osnovni, id * 10, veznik)
+    End Sub
+
+    Sub DodajRijec(mapa As String, idJezik As Integer, sta As String, vrijednost As String)
+        Izvrsi(mapa, "INSERT INTO Rijeci (IDJezik, Sta, Vrijednost, Vrsta) VALUES (?, ?, ?, 0)", idJezik, sta, vrijednost)
+    End Sub
+
+    ' A folder with Hrvatski (ID 1, the default, with its words) and English (ID 2, with its words,
+    ' number-group words and the number words of 5).
+    Function DvaJezika() As String
+        Dim mapa = NovaBaza()
+        DodajJezik(mapa, 1, "Hrvatski", 1, "i")
+        DodajRijec(mapa, 1, "BrojRacuna", "RAČUN broj ")
+        DodajJezik(mapa, 2, "English", 0, "and")
+        DodajRijec(mapa, 2, "BrojRacuna", "INVOICE no. ")
+        DodajRijec(mapa, 2, "DokumentUkupno", "TOTAL :")
+        Izvrsi(mapa, "INSERT INTO IznosiGrupe VALUES (2, 'hundred', 'hundreds', 'thousand', 'thousands', 'million', 'millions', 'billion', 'billions')")
+        Izvrsi(mapa, "INSERT INTO IznosiBroj VALUES (5, 2, 'five', 'five thousand', NULL, '')")
+        Return mapa
+    End Function
+
 End Module
