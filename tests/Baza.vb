@@ -1,9 +1,13 @@
 ' Test helpers: a fresh folder with a Jezici.sqlite made from the shipped schema, and SQL run on it.
 Friend Module Baza
 
+    ' A new, empty temporary folder.
+    Function NovaMapa() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "jezici-" & Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
     Function NovaBaza() As String
-        Dim mapa As String = Path.Combine(Path.GetTempPath(), "jezici-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(mapa)
+        Dim mapa = NovaMapa()
         Izvrsi(mapa, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Jezici.sql")))
         Return mapa
     End Function
@@ -21,6 +25,7 @@ Friend Module Baza
         End Using
     End Function
 
+    ' Adds a row to Jezici; its GID is id * 10.
     Sub DodajJezik(mapa As String, id As Integer, naziv As String, osnovni As Integer, veznik As String)
         Izvrsi(mapa, "INSERT INTO Jezici (ID, Naziv, Osnovni, GID, Veznik) VALUES (?, ?, ?, ?, ?)", id, naziv, osnovni, id * 10, veznik)
     End Sub

@@ -81,9 +81,7 @@ Public Class PraviloTests
                     Next
                 End Sub
             sat.Start()
-            Dim mapa = Path.Combine(Path.GetTempPath(), "jezici-" & Guid.NewGuid().ToString("N"))
-            Directory.CreateDirectory(mapa)
-            jezik = New TrenutniJezik(mapa)
+            jezik = New TrenutniJezik(NovaMapa())
         End Using
         Assert.Contains("Greška", naslovi)
         Assert.Equal(0, jezik.TablaJezici.Rows.Count)
