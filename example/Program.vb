@@ -2,7 +2,7 @@
 Module Program
 
     Sub Main(args As String())
-        Dim jezik As New TrenutniJezik(args(0))
+        Dim jezik As New TrenutniJezik(IO.Path.GetFullPath(args(0)))
 
         For Each red As DataRow In jezik.TablaJezici.Rows
             Console.WriteLine("{0}  {1}  Osnovni {2}", red("ID"), red("Naziv"), red("Osnovni"))
