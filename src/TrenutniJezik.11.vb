@@ -148,7 +148,7 @@ Partial Public Class TrenutniJezik
     Private _Milijun As String = "milijun"
     Private _MilijunM As String = "milijuna"
     Private _Milijarda As String = "milijarda"
-    Private _MilijardaM As String = "milijarda"
+    Private _MilijardaM As String = "milijarde"
 
 
     ''' <summary>

@@ -385,7 +385,7 @@ Partial Public Class TrenutniJezik
         _TisucaM = "tisuće"
         _Milijun = "milijun"
         _Milijarda = "milijarda"
-        _MilijardaM = "milijarda"
+        _MilijardaM = "milijarde"
         _MilijunM = "milijuna"
 
 
@@ -467,7 +467,7 @@ Partial Public Class TrenutniJezik
                 ReturnValue = "milijarda"
 
             Case "MilijardaM"
-                ReturnValue = "milijarda"
+                ReturnValue = "milijarde"
 
             Case "VALUTA_TEXT"
                 ReturnValue = "Valuta : "

@@ -160,7 +160,7 @@ Partial Public Class TrenutniJezik
                     _TisucaM = "tisuće"
                     _Milijun = "milijun"
                     _Milijarda = "milijarda"
-                    _MilijardaM = "milijarda"
+                    _MilijardaM = "milijarde"
                     _MilijunM = "milijuna"
                 End If
                 Rdr.Close()

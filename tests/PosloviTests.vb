@@ -74,7 +74,7 @@ Public Class PosloviTests
             Assert.Equal("i", jezik.Veznik)
             Assert.Equal("sto", jezik.Stotina)
             Assert.Equal("stotine", jezik.StotinaM)
-            Assert.Equal("milijarda", jezik.MilijardaM)
+            Assert.Equal("milijarde", jezik.MilijardaM)
         End Using
     End Sub
 
