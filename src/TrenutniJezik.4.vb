@@ -39,6 +39,9 @@ Partial Public Class TrenutniJezik
         Set(ByVal value As String)
             _GlobalIspis_KarticePartnera = value
             NotifyPropertyChanged("GlobalIspis_KarticePartnera")
+            NotifyPropertyChanged("GlobalIspis_KarticePartnera_PDF")
+            NotifyPropertyChanged("GlobalIspis_KarticePartnera_Word")
+            NotifyPropertyChanged("GlobalIspis_KarticePartnera_Excel")
         End Set
     End Property
 
