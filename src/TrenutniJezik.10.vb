@@ -622,7 +622,7 @@ Partial Public Class TrenutniJezik
                     ' Reached only when the older-layout path also fails. Osnovni is cleared, so
                     ' no language is loaded afterwards.
                     MsgBox("Greška kod učitavanja jezika !!!" & vbNewLine & _
-                           "Opis greške : " & ex.Message, MsgBoxStyle.Critical, "Greška")
+                           "Opis greške : " & exc.Message, MsgBoxStyle.Critical, "Greška")
                     Osnovni = False
                 End Try
             Finally
