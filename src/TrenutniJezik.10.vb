@@ -351,6 +351,7 @@ Partial Public Class TrenutniJezik
                     comm.ExecuteNonQuery()
 
                 End If
+                comm.Dispose()
 
             Catch ex As Exception
                 'Stara verzija
@@ -617,6 +618,7 @@ Partial Public Class TrenutniJezik
                         .Item("@Vrsta").Value = 0
                     End With
                     comm.ExecuteNonQuery()
+                    comm.Dispose()
 
                 Catch exc As Exception
                     ' Reached only when the older-layout path also fails. Osnovni is cleared, so

@@ -38,7 +38,7 @@ Partial Public Class TrenutniJezik
         ' The connection is made once, on the first call, from PutDoBaze and kept in dbBrojevi.
         ' This method never closes it, so every later call on the same instance reuses it.
         If dbBrojevi Is Nothing Then dbBrojevi = New SQLite.SQLiteConnection(PutDoBaze)
-        Dim komanda As SQLite.SQLiteCommand
+        Dim komanda As SQLite.SQLiteCommand = Nothing
         Dim upit As String
         Try
             ' Opens only when the connection isn't already open, so repeated calls don't open it
@@ -91,6 +91,8 @@ Partial Public Class TrenutniJezik
 
         Catch ex As Exception
 
+        Finally
+            If komanda IsNot Nothing Then komanda.Dispose()
         End Try
         ' On every path through the Try this is a String, never Nothing.
         Return Jedan

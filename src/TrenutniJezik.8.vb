@@ -601,45 +601,12 @@ Partial Public Class TrenutniJezik
                 ' queries fail, the table is left empty.
                 _TablicaJezici.Rows.Clear()
                 
-                Dim DataReader As SQLiteDataReader
                 con.Open()
 
                 ' The column order here must match the column order of _TablicaJezici, because the
                 ' copy below goes by index.
-                Dim Cmd As SQLiteCommand = New SQLiteCommand("SELECT ID, Naziv, Osnovni, GID, Veznik FROM Jezici", con)
-
-
-                DataReader = Cmd.ExecuteReader
-
-                With DataReader
-                    Dim Red As DataRow = Nothing
-                    Dim i As Integer
-
-                    While .Read
-
-                        Red = _TablicaJezici.NewRow
-                        For i = 0 To .FieldCount - 1
-                            ' Copies by ordinal. If the reader has more columns than the table,
-                            ' Red(i) throws and control passes to the fallback query.
-                            Red(i) = .Item(i)
-                        Next
-
-                        _TablicaJezici.Rows.Add(Red)
-                    End While
-
-                    .Close()
-                End With
-            Catch ex As Exception
-
-                Try
-
-                    '******************************************************************************************
-                    'Izlazi u slucaju da su napravljeni novi stupci u .db dokumentu
-                    Dim Cmd2 As SQLiteCommand = New SQLiteCommand("SELECT ID, Naziv, Osnovni FROM Jezici", con)
-
-                    ' Runs on the connection opened above. If Open itself failed, this also fails
-                    ' and ends in the message box. Rows loaded here leave GID and Veznik unset.
-                    Dim DataReader As SQLiteDataReader = Cmd2.ExecuteReader
+                Using Cmd As SQLiteCommand = New SQLiteCommand("SELECT ID, Naziv, Osnovni, GID, Veznik FROM Jezici", con),
+                      DataReader As SQLiteDataReader = Cmd.ExecuteReader
 
                     With DataReader
                         Dim Red As DataRow = Nothing
@@ -649,13 +616,44 @@ Partial Public Class TrenutniJezik
 
                             Red = _TablicaJezici.NewRow
                             For i = 0 To .FieldCount - 1
+                                ' Copies by ordinal. If the reader has more columns than the table,
+                                ' Red(i) throws and control passes to the fallback query.
                                 Red(i) = .Item(i)
                             Next
 
                             _TablicaJezici.Rows.Add(Red)
                         End While
+
                         .Close()
                     End With
+                End Using
+            Catch ex As Exception
+
+                Try
+
+                    '******************************************************************************************
+                    'Izlazi u slucaju da su napravljeni novi stupci u .db dokumentu
+                    ' Runs on the connection opened above. If Open itself failed, this also fails
+                    ' and ends in the message box. Rows loaded here leave GID and Veznik unset.
+                    Using Cmd2 As SQLiteCommand = New SQLiteCommand("SELECT ID, Naziv, Osnovni FROM Jezici", con),
+                          DataReader As SQLiteDataReader = Cmd2.ExecuteReader
+
+                        With DataReader
+                            Dim Red As DataRow = Nothing
+                            Dim i As Integer
+
+                            While .Read
+
+                                Red = _TablicaJezici.NewRow
+                                For i = 0 To .FieldCount - 1
+                                    Red(i) = .Item(i)
+                                Next
+
+                                _TablicaJezici.Rows.Add(Red)
+                            End While
+                            .Close()
+                        End With
+                    End Using
                     '******************************************************************************************
 
                 Catch ex_source As Exception

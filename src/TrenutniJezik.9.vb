@@ -17,9 +17,9 @@ Partial Public Class TrenutniJezik
         Dim Ucitano As Boolean = False
 
         Using SQLiteCon As New SQLiteConnection(PutDoBaze)
+            Dim CMD As SQLiteCommand = Nothing
+            Dim Rdr As SQLiteDataReader = Nothing
             Try
-                Dim CMD As SQLiteCommand
-                Dim Rdr As SQLiteDataReader
                 ' The id is stored before anything can fail, so it changes even when loading the
                 ' words fails.
                 _IDJezik = JezikId
@@ -170,6 +170,8 @@ Partial Public Class TrenutniJezik
                 ' loaded and the rest keep their earlier values.
                 MsgBox("Greška kod učitavanja jezika !!!" & vbNewLine & "Opis greške : " & ex.Message, MsgBoxStyle.Critical, "Greška")
             Finally
+                If Rdr IsNot Nothing Then Rdr.Close()
+                If CMD IsNot Nothing Then CMD.Dispose()
                 SQLiteCon.Close()
             End Try
         End Using
