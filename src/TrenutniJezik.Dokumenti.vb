@@ -54,24 +54,16 @@ Partial Public Class TrenutniJezik
             ' method returns an empty string.
             Select Case sta
                 Case 3
-                    upit = upit & "Jedinicno" & ",'') " & _
-                "FROM " & "IznosiBroj" & " WHERE " & "Broj" & " = @Broj" & " AND " & _
-                "IDJezik" & " = @IDJezik"
+                    upit = upit & "Jedinicno,'') FROM IznosiBroj WHERE Broj = @Broj AND IDJezik = @IDJezik"
 
                 Case 2
-                    upit = upit & "Tisuca" & ",'') " & _
-                "FROM " & "IznosiBroj" & " WHERE " & "Broj" & " = @Broj" & " AND " & _
-                "IDJezik" & " = @IDJezik"
+                    upit = upit & "Tisuca,'') FROM IznosiBroj WHERE Broj = @Broj AND IDJezik = @IDJezik"
 
                 Case 1
-                    upit = upit & "Milion" & ",'') " & _
-                    "FROM " & "IznosiBroj" & " WHERE " & "Broj" & " = @Broj" & " AND " & _
-                    "IDJezik" & " = @IDJezik"
+                    upit = upit & "Milion,'') FROM IznosiBroj WHERE Broj = @Broj AND IDJezik = @IDJezik"
 
                 Case 0
-                    upit = upit & "Milijarda" & ",'') " & _
-                    "FROM " & "IznosiBroj" & " WHERE " & "Broj" & " = @Broj" & " AND " & _
-                    "IDJezik" & " = @IDJezik"
+                    upit = upit & "Milijarda,'') FROM IznosiBroj WHERE Broj = @Broj AND IDJezik = @IDJezik"
             End Select
 
             ' A new command is built on every call. The four query texts differ only in the column
