@@ -33,7 +33,7 @@ Partial Public Class TrenutniJezik
     Public Function DajStringBroj(ByVal Broj As Integer, ByVal sta As Integer) As String
         ' Starts as an empty string, so every path that ends in the Catch returns "" and never
         ' Nothing.
-        Dim Jedan As String = String.Empty
+        Dim Rijec As String = String.Empty
 
         ' The connection is made once, on the first call, from PutDoBaze and kept in dbBrojevi.
         ' This method never closes it, so every later call on the same instance reuses it.
@@ -76,10 +76,10 @@ Partial Public Class TrenutniJezik
             komanda.Parameters.AddWithValue("@IDJezik", _IDJezik)
             ' IFNULL turns a NULL cell into '', so a row whose word is missing gives an empty
             ' string and not DBNull. When no row matches both Broj and the active language,
-            ' ExecuteScalar returns Nothing and ToString throws. The Catch then leaves Jedan empty
+            ' ExecuteScalar returns Nothing and ToString throws. The Catch then leaves Rijec empty
             ' as well. Callers get the same empty result for a missing row, an empty cell, an
             ' unknown sta or a failed Open, and can't tell them apart.
-            Jedan = komanda.ExecuteScalar.ToString
+            Rijec = komanda.ExecuteScalar.ToString
 
         Catch ex As Exception
 
@@ -87,7 +87,7 @@ Partial Public Class TrenutniJezik
             If komanda IsNot Nothing Then komanda.Dispose()
         End Try
         ' On every path through the Try this is a String, never Nothing.
-        Return Jedan
+        Return Rijec
     End Function
 #End Region
 #Region "propertiiYYY - Stavke koje nisu spremljene u bazu vec ostaju samo u memorijiStavke koje nisu spremljene u bazu vec ostaju samo u memoriji"
