@@ -90,7 +90,7 @@ Partial Public Class TrenutniJezik
         Return Rijec
     End Function
 #End Region
-#Region "propertiiYYY - Stavke koje nisu spremljene u bazu vec ostaju samo u memorijiStavke koje nisu spremljene u bazu vec ostaju samo u memoriji"
+#Region "Properties - Stavke koje nisu spremljene u bazu vec ostaju samo u memoriji"
 
     Public Property Veznik() As String
         Get
