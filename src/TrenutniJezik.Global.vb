@@ -1236,11 +1236,11 @@ Partial Public Class TrenutniJezik
     End Property
     Public Property GlobalIspis_DecimaleUKoloni_Cijena() As String
         Get
-            ' Chr(34) is the double-quote character. The result is this label followed by the
+            ' ControlChars.Quote is the double quote. The result is this label followed by the
             ' price label in quotes, with no separator added. For example, "Decimals in column "
             ' and "Price" give Decimals in column "Price", so any space must already be part of
             ' the base label.
-            Return Me._GlobalIspis_DecimaleUKoloni & Chr(34) & Me._Global_Cijena & Chr(34)
+            Return Me._GlobalIspis_DecimaleUKoloni & ControlChars.Quote & Me._Global_Cijena & ControlChars.Quote
         End Get
         Set(value As String)
         End Set
@@ -1250,7 +1250,7 @@ Partial Public Class TrenutniJezik
             ' Same shape as the price variant, using the quantity label. VB's & treats Nothing as
             ' an empty string, so an unset quantity label yields the base text followed by two
             ' bare quote characters rather than an error.
-            Return Me._GlobalIspis_DecimaleUKoloni & Chr(34) & Me._Global_Kolicina & Chr(34)
+            Return Me._GlobalIspis_DecimaleUKoloni & ControlChars.Quote & Me._Global_Kolicina & ControlChars.Quote
         End Get
         Set(value As String)
         End Set
