@@ -195,7 +195,7 @@ Partial Public Class TrenutniJezik
     ''' </summary>
     Public Property frmPartneri_PopisPartnera_PDF As String
         Get
-            Return _frmPartneri_PopisPartnera & (" -> PDF")
+            Return _frmPartneri_PopisPartnera & " -> PDF"
         End Get
         Set(value As String)
         End Set
@@ -208,7 +208,7 @@ Partial Public Class TrenutniJezik
     ''' </summary>
     Public Property frmPartneri_PopisPartnera_Excel As String
         Get
-            Return _frmPartneri_PopisPartnera & (" -> Excel")
+            Return _frmPartneri_PopisPartnera & " -> Excel"
         End Get
         Set(value As String)
         End Set
@@ -221,7 +221,7 @@ Partial Public Class TrenutniJezik
     ''' </summary>
     Public Property frmPartneri_PopisPartnera_Word As String
         Get
-            Return _frmPartneri_PopisPartnera & (" -> Word")
+            Return _frmPartneri_PopisPartnera & " -> Word"
         End Get
         Set(value As String)
         End Set
